@@ -11,7 +11,7 @@ Module Program
     End Function
 
     ''' <summary>
-    ''' A 10 s tone, with a 320x240 picture when the name ends in a video extension.
+    ''' A 10 s tone, with a 320x240 picture unless the name ends in .mp3.
     ''' </summary>
     Function MakeSource(ByVal name As String) As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
