@@ -214,7 +214,6 @@ Module mcvCustom
     ''' </summary>
     Public Sub myinitializeV(ByVal cutter As Integer)
 
-        ' we first handle the videos.
         If cutter = 0 Then
 
             Form1.first = 1
@@ -280,7 +279,6 @@ Module mcvCustom
 
         End If
 
-        ' And now the videos ends.
 
 
 
